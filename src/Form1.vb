@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private p As Long = 6000
+    Private money As Long = 6000
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
 
     End Sub
@@ -35,7 +35,6 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim T As Integer
-        Dim money As Long = 6000
         ' With nothing chosen, SelectedIndex is -1, which gives 6060.
         T = ComboBox27.SelectedIndex
 
