@@ -34,17 +34,17 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim T As Integer
+        Dim riskIndex As Integer
         ' With nothing chosen, SelectedIndex is -1, which gives 6060.
-        T = ComboBox27.SelectedIndex
+        riskIndex = ComboBox27.SelectedIndex
 
-        ' T is the list position, not the shown level: the list reads "10" down to "0", then "11"
+        ' riskIndex is the list position, not the shown level: the list reads "10" down to "0", then "11"
         ' to "20". Index 10 gives 6000 - 600 = 5400, and index 11 gives 6060.
-        If T < 11 Then
-            ' "/" divides as Double, so T / 100 is not cut to zero.
-            TextBox1.Text = money - money * (T / 100)
+        If riskIndex < 11 Then
+            ' "/" divides as Double, so riskIndex / 100 is not cut to zero.
+            TextBox1.Text = money - money * (riskIndex / 100)
         Else
-            TextBox1.Text = money + money * ((T - 10) / 100)
+            TextBox1.Text = money + money * ((riskIndex - 10) / 100)
         End If
 
     End Sub
